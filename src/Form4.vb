@@ -1,0 +1,142 @@
+Imports System.IO
+
+
+Public Class Form4
+    Dim WithEvents objprocess1 As Process
+    Dim modulename As String
+
+    Private Shared Function QuoteShellArg(ByVal value As String) As String
+        ' Wraps the value in single quotes so the phone's shell treats it as one word. Each
+        ' embedded quote becomes '\'' (close, escaped quote, reopen), so it's becomes 'it'\''s'.
+        Return "'" & Replace(value, "'", "'\''") & "'"
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Label3.Text = " Status: killing adb server"
+        Dim kill As New Process
+        Dim kill_si As New ProcessStartInfo
+        kill_si.WindowStyle = ProcessWindowStyle.Hidden
+        kill_si.FileName = Form1.adbPath
+        kill_si.Arguments = " kill-server"
+        kill.StartInfo = kill_si
+        kill.Start()
+        kill.WaitForExit()
+
+
+        Label3.Text = " Status: waiting for device"
+        Dim start As New Process
+        Dim start_si As New ProcessStartInfo
+        start_si.FileName = Form1.adbPath
+        start_si.WindowStyle = ProcessWindowStyle.Hidden
+        start_si.Arguments = " start-server"
+        start.StartInfo = start_si
+        start.Start()
+        start.WaitForExit()
+
+        Label3.Text = " Status: pushing modules"
+
+        If Form2.cwm = True Then
+            Dim ModuleProc As New Process
+            Dim ModuleProc_si As New ProcessStartInfo
+            ModuleProc_si.FileName = Form1.adbPath
+            ModuleProc_si.WindowStyle = ProcessWindowStyle.Hidden
+
+            Dim ModulePath() As String
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            For Each Module_ In ModulePath
+                ' Chr(34) keeps a local path that contains spaces as a single adb argument.
+                ModuleProc_si.Arguments = " push " & Chr(34) & Module_ & Chr(34) & " /sdcard/"
+                ModuleProc.StartInfo = ModuleProc_si
+                ModuleProc.Start()
+                ModuleProc.WaitForExit()
+            Next
+        Else
+            Dim ModuleProc As New Process
+            Dim ModuleProc_si As New ProcessStartInfo
+            ModuleProc_si.FileName = Form1.adbPath
+            ModuleProc_si.WindowStyle = ProcessWindowStyle.Hidden
+
+            For Each Module_ As String In Form2.ListBox1.Items
+                ModuleProc_si.Arguments = " push " & Chr(34) & Module_ & Chr(34) & " /sdcard/"
+                ModuleProc.StartInfo = ModuleProc_si
+                ModuleProc.Start()
+                ModuleProc.WaitForExit()
+            Next
+        End If
+
+
+        Label3.Text = " Status: remounting system"
+        objprocess1 = New Process()
+        objprocess1.StartInfo.FileName = Form1.adbPath
+        objprocess1.StartInfo.Arguments = "shell"
+        objprocess1.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
+        objprocess1.StartInfo.RedirectStandardInput = True
+        objprocess1.StartInfo.UseShellExecute = False
+        objprocess1.StartInfo.RedirectStandardOutput = True
+        objprocess1.Start()
+
+        ' All following lines go to one shell through stdin, in order. su comes first so the
+        ' remount, rm and cp run as root, and the remount must come before any write to /system.
+        objprocess1.StandardInput.WriteLine("su")
+        objprocess1.StandardInput.WriteLine("mount -o remount,rw /dev/block/mmcblk0p25 /system")
+        ' The old modules are deleted before the new copies are made, so matching names are not
+        ' removed afterwards.
+        objprocess1.StandardInput.WriteLine("busybox rm /system/lib/modules/*.ko")
+
+        Label3.Text = " Status: applying modules"
+        If Form2.cwm = True Then
+            Dim ModulePath() As String
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            For Each Module_ In ModulePath
+                modulename = Path.GetFileName(Module_)
+                ' adb push kept the file name under /sdcard/, so the copy source is built from the
+                ' file name alone.
+                objprocess1.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
+            Next
+        Else
+            For Each Module_ As String In Form2.ListBox1.Items
+                modulename = Path.GetFileName(Module_)
+                objprocess1.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
+            Next
+        End If
+
+
+        Label3.Text = " Status: cleaning up"
+        ' The file list must come from the same source as the push and copy steps, or temporary
+        ' copies are left behind.
+        If Form2.cwm = True Then
+            Dim ModulePath() As String
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            For Each Module_ In ModulePath
+                modulename = Path.GetFileName(Module_)
+                objprocess1.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
+            Next
+        Else
+
+            For Each Module_ As String In Form2.ListBox1.Items
+                modulename = Path.GetFileName(Module_)
+                objprocess1.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
+            Next
+        End If
+        ' The first exit leaves the su shell and the second leaves the adb shell; WaitForExit
+        ' blocks until both are read.
+        objprocess1.StandardInput.WriteLine("exit")
+        objprocess1.StandardInput.WriteLine("exit")
+        objprocess1.WaitForExit()
+        Label3.Text = " Module(s) pushed and applied!"
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Form2.cwm = True Then
+            Dim newzip As String
+            newzip = Application.StartupPath.ToString & "\temp"
+
+            ' True deletes the temp folder together with everything inside it.
+            Directory.Delete(newzip, True)
+
+
+        End If
+        End
+    End Sub
+End Class
