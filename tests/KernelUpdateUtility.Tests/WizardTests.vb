@@ -3,7 +3,8 @@
 Public Class WizardTests
     Implements IDisposable
 
-    Private ReadOnly phone As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly root As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly phone As String = Path.Combine(root, "phone")
     Private ReadOnly temp As String = Path.Combine(System.Windows.Forms.Application.StartupPath, "temp")
 
     Public Sub New()
@@ -18,18 +19,22 @@ Public Class WizardTests
         Forms.Form3 = Nothing
         Forms.Form4 = Nothing
         If Directory.Exists(temp) Then Directory.Delete(temp, True)
-        Directory.Delete(phone, True)
+        Directory.Delete(root, True)
     End Sub
 
-    ' A zip whose entries each hold their own name.
-    Private Function MakeZip(ParamArray entries() As String) As String
-        Dim folder = Path.Combine(phone, "zip")
-        For Each entry In entries
-            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(folder, entry)))
-            File.WriteAllText(Path.Combine(folder, entry), entry)
+    ' Files that each hold their own name, in a folder of their own.
+    Private Function MakeFiles(ParamArray names() As String) As String
+        Dim folder = Path.Combine(root, "files")
+        For Each name In names
+            Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(folder, name)))
+            File.WriteAllText(Path.Combine(folder, name), name)
         Next
-        Dim zip = Path.Combine(phone, "kernel.zip")
-        IO.Compression.ZipFile.CreateFromDirectory(folder, zip)
+        Return folder
+    End Function
+
+    Private Function MakeZip(ParamArray entries() As String) As String
+        Dim zip = Path.Combine(root, "kernel.zip")
+        IO.Compression.ZipFile.CreateFromDirectory(MakeFiles(entries), zip)
         Return zip
     End Function
 
@@ -55,10 +60,10 @@ Public Class WizardTests
         Forms.Form4.Visible = True
         Forms.Form4.Button1.PerformClick()
         Assert.Equal(" Module(s) pushed and applied!", Forms.Form4.Label3.Text)
+        Assert.Empty(Directory.GetFiles(Path.Combine(phone, "sdcard")))
     End Sub
 
     Private Function PhoneModules() As String()
-        Assert.Empty(Directory.GetFiles(Path.Combine(phone, "sdcard")))
         Return Directory.GetFiles(Path.Combine(phone, "system/lib/modules")).Select(AddressOf Path.GetFileName).OrderBy(Function(name) name).ToArray()
     End Function
 
@@ -106,7 +111,7 @@ Public Class WizardTests
 
     <Fact>
     Public Sub Chosen_zImage_is_flashed_then_Next_reboots_to_Form4()
-        Forms.Form2.OpenFileDialog1.FileName = MakeZip("zImage").Replace("kernel.zip", "zip/zImage")
+        Forms.Form2.OpenFileDialog1.FileName = Path.Combine(MakeFiles("zImage"), "zImage")
         Flash()
         Assert.Equal("zImage", OnPhone("zimage"))
         Forms.Form3.Button3.PerformClick()
@@ -125,8 +130,8 @@ Public Class WizardTests
 
     <Fact>
     Public Sub Chosen_modules_are_applied_even_with_quotes_and_spaces_in_their_names()
-        MakeZip("my modules/c.ko", "my modules/it's.ko")
-        Forms.Form2.ListBox1.Items.AddRange(Directory.GetFiles(Path.Combine(phone, "zip/my modules")))
+        Dim folder = Path.Combine(MakeFiles("my modules/c.ko", "my modules/it's.ko"), "my modules")
+        Forms.Form2.ListBox1.Items.AddRange(Directory.GetFiles(folder))
         ApplyModules()
         Assert.Equal({"c.ko", "it's.ko"}, PhoneModules())
     End Sub
