@@ -37,6 +37,7 @@ Public Class Form3
 		flash.Start()
 		' Blocks the UI thread until fastboot exits; Next is enabled only after that.
 		flash.WaitForExit()
+		flash.Dispose()
 		Label4.Text = " Congratulations, flashing is done! Now click next to go back to Android"
 		Button3.Enabled = True
 	End Sub

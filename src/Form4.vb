@@ -21,6 +21,7 @@ Public Class Form4
         kill.StartInfo = kill_si
         kill.Start()
         kill.WaitForExit()
+        kill.Dispose()
 
 
         Label3.Text = " Status: waiting for device"
@@ -32,6 +33,7 @@ Public Class Form4
         start.StartInfo = start_si
         start.Start()
         start.WaitForExit()
+        start.Dispose()
 
         Label3.Text = " Status: pushing modules"
 
@@ -50,6 +52,7 @@ Public Class Form4
                 ModuleProc.Start()
                 ModuleProc.WaitForExit()
             Next
+            ModuleProc.Dispose()
         Else
             Dim ModuleProc As New Process
             Dim ModuleProc_si As New ProcessStartInfo
@@ -62,6 +65,7 @@ Public Class Form4
                 ModuleProc.Start()
                 ModuleProc.WaitForExit()
             Next
+            ModuleProc.Dispose()
         End If
 
 
@@ -74,6 +78,8 @@ Public Class Form4
         objprocess1.StartInfo.UseShellExecute = False
         objprocess1.StartInfo.RedirectStandardOutput = True
         objprocess1.Start()
+        ' The shell's output is read as it comes, so a full pipe can't stop the shell.
+        objprocess1.BeginOutputReadLine()
 
         ' All following lines go to one shell through stdin, in order. su comes first so the
         ' remount, rm and cp run as root, and the remount must come before any write to /system.
@@ -123,6 +129,7 @@ Public Class Form4
         objprocess1.StandardInput.WriteLine("exit")
         objprocess1.StandardInput.WriteLine("exit")
         objprocess1.WaitForExit()
+        objprocess1.Dispose()
         Label3.Text = " Module(s) pushed and applied!"
 
     End Sub
