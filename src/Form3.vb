@@ -14,13 +14,13 @@ Public Class Form3
 
 			' Search order matters: a zImage wins over either boot.img, and temp\tmp is tried
 			' before temp. zImage goes to the zimage partition, boot.img to boot.
-			If Dir(Application.StartupPath.ToString + "\temp\kernel\zImage") <> "" Then
+			If Dir(Application.StartupPath + "\temp\kernel\zImage") <> "" Then
 				' Quotes keep a startup path containing spaces as one argument.
-				theFlash.Arguments = " flash zimage " + """" + Application.StartupPath.ToString + "\temp\kernel\zImage" + """"
-			ElseIf Dir(Application.StartupPath.ToString + "\temp\tmp\boot.img") <> "" Then
-				theFlash.Arguments = " flash boot " + """" + Application.StartupPath.ToString + "\temp\tmp\boot.img" + """"
-			ElseIf Dir(Application.StartupPath.ToString + "\temp\boot.img") <> "" Then
-				theFlash.Arguments = " flash boot " + """" + Application.StartupPath.ToString + "\temp\boot.img" + """"
+				theFlash.Arguments = " flash zimage " + """" + Application.StartupPath + "\temp\kernel\zImage" + """"
+			ElseIf Dir(Application.StartupPath + "\temp\tmp\boot.img") <> "" Then
+				theFlash.Arguments = " flash boot " + """" + Application.StartupPath + "\temp\tmp\boot.img" + """"
+			ElseIf Dir(Application.StartupPath + "\temp\boot.img") <> "" Then
+				theFlash.Arguments = " flash boot " + """" + Application.StartupPath + "\temp\boot.img" + """"
 			Else
 				' End quits the whole application, not just this step.
 				MsgBox("Kernel image not found!")
@@ -29,7 +29,7 @@ Public Class Form3
 
 		Else
 
-			theFlash.Arguments = " flash zimage " + """" + Form2.OpenFileDialog1.FileName.ToString + """"
+			theFlash.Arguments = " flash zimage " + """" + Form2.OpenFileDialog1.FileName + """"
 
 		End If
 

@@ -44,7 +44,7 @@ Public Class Form4
             ModuleProc_si.WindowStyle = ProcessWindowStyle.Hidden
 
             Dim ModulePath() As String
-            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath & "\temp\system\lib\modules\")
             For Each Module_ In ModulePath
                 ' Chr(34) keeps a local path that contains spaces as a single adb argument.
                 ModuleProc_si.Arguments = " push " & Chr(34) & Module_ & Chr(34) & " /sdcard/"
@@ -92,7 +92,7 @@ Public Class Form4
         Label3.Text = " Status: applying modules"
         If Form2.cwm = True Then
             Dim ModulePath() As String
-            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath & "\temp\system\lib\modules\")
             For Each Module_ In ModulePath
                 modulename = Path.GetFileName(Module_)
                 ' adb push kept the file name under /sdcard/, so the copy source is built from the
@@ -112,7 +112,7 @@ Public Class Form4
         ' copies are left behind.
         If Form2.cwm = True Then
             Dim ModulePath() As String
-            ModulePath = IO.Directory.GetFiles(Application.StartupPath.ToString() & "\temp\system\lib\modules\")
+            ModulePath = IO.Directory.GetFiles(Application.StartupPath & "\temp\system\lib\modules\")
             For Each Module_ In ModulePath
                 modulename = Path.GetFileName(Module_)
                 objprocess1.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
@@ -136,11 +136,8 @@ Public Class Form4
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Form2.cwm = True Then
-            Dim newzip As String
-            newzip = Application.StartupPath.ToString & "\temp"
-
             ' True deletes the temp folder together with everything inside it.
-            Directory.Delete(newzip, True)
+            Directory.Delete(Application.StartupPath & "\temp", True)
 
 
         End If
