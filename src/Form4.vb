@@ -2,7 +2,7 @@ Imports System.IO
 
 
 Public Class Form4
-    Dim WithEvents objprocess1 As Process
+    Dim WithEvents shellProcess As Process
     Dim modulename As String
 
     Private Shared Function QuoteShellArg(ByVal value As String) As String
@@ -70,24 +70,24 @@ Public Class Form4
 
 
         Label3.Text = " Status: remounting system"
-        objprocess1 = New Process()
-        objprocess1.StartInfo.FileName = Form1.adbPath
-        objprocess1.StartInfo.Arguments = "shell"
-        objprocess1.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
-        objprocess1.StartInfo.RedirectStandardInput = True
-        objprocess1.StartInfo.UseShellExecute = False
-        objprocess1.StartInfo.RedirectStandardOutput = True
-        objprocess1.Start()
+        shellProcess = New Process()
+        shellProcess.StartInfo.FileName = Form1.adbPath
+        shellProcess.StartInfo.Arguments = "shell"
+        shellProcess.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
+        shellProcess.StartInfo.RedirectStandardInput = True
+        shellProcess.StartInfo.UseShellExecute = False
+        shellProcess.StartInfo.RedirectStandardOutput = True
+        shellProcess.Start()
         ' The shell's output is read as it comes, so a full pipe can't stop the shell.
-        objprocess1.BeginOutputReadLine()
+        shellProcess.BeginOutputReadLine()
 
         ' All following lines go to one shell through stdin, in order. su comes first so the
         ' remount, rm and cp run as root, and the remount must come before any write to /system.
-        objprocess1.StandardInput.WriteLine("su")
-        objprocess1.StandardInput.WriteLine("mount -o remount,rw /dev/block/mmcblk0p25 /system")
+        shellProcess.StandardInput.WriteLine("su")
+        shellProcess.StandardInput.WriteLine("mount -o remount,rw /dev/block/mmcblk0p25 /system")
         ' The old modules are deleted before the new copies are made, so matching names are not
         ' removed afterwards.
-        objprocess1.StandardInput.WriteLine("busybox rm /system/lib/modules/*.ko")
+        shellProcess.StandardInput.WriteLine("busybox rm /system/lib/modules/*.ko")
 
         Label3.Text = " Status: applying modules"
         If Form2.cwm = True Then
@@ -97,12 +97,12 @@ Public Class Form4
                 modulename = Path.GetFileName(Module_)
                 ' adb push kept the file name under /sdcard/, so the copy source is built from the
                 ' file name alone.
-                objprocess1.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
+                shellProcess.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
             Next
         Else
             For Each Module_ As String In Form2.ListBox1.Items
                 modulename = Path.GetFileName(Module_)
-                objprocess1.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
+                shellProcess.StandardInput.WriteLine("busybox cp " & QuoteShellArg("/sdcard/" & modulename) & " " & QuoteShellArg("/system/lib/modules/" & modulename))
             Next
         End If
 
@@ -115,21 +115,21 @@ Public Class Form4
             ModulePath = IO.Directory.GetFiles(Application.StartupPath & "\temp\system\lib\modules\")
             For Each Module_ In ModulePath
                 modulename = Path.GetFileName(Module_)
-                objprocess1.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
+                shellProcess.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
             Next
         Else
 
             For Each Module_ As String In Form2.ListBox1.Items
                 modulename = Path.GetFileName(Module_)
-                objprocess1.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
+                shellProcess.StandardInput.WriteLine("busybox rm " & QuoteShellArg("/sdcard/" & modulename))
             Next
         End If
         ' The first exit leaves the su shell and the second leaves the adb shell; WaitForExit
         ' blocks until both are read.
-        objprocess1.StandardInput.WriteLine("exit")
-        objprocess1.StandardInput.WriteLine("exit")
-        objprocess1.WaitForExit()
-        objprocess1.Dispose()
+        shellProcess.StandardInput.WriteLine("exit")
+        shellProcess.StandardInput.WriteLine("exit")
+        shellProcess.WaitForExit()
+        shellProcess.Dispose()
         Label3.Text = " Module(s) pushed and applied!"
 
     End Sub
